@@ -6,21 +6,20 @@ Public Class Form1
         PictureBox1.Hide()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Async Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Label1.Show()
         Button1.Hide()
         Me.Text = "????"
-        Threading.Thread.Sleep(1000)
+        Await Threading.Tasks.Task.Delay(1000)
         Me.Text = "MAX"
         Label1.Hide()
-        Threading.Thread.Sleep(1000)
+        Await Threading.Tasks.Task.Delay(1000)
 
         PictureBox1.Show()
-        ' Ticks wait until this handler returns, since Sleep holds the UI thread.
         Timer1.Start()
-        Threading.Thread.Sleep(100)
+        Await Threading.Tasks.Task.Delay(100)
         Me.Text = "DELETE REBOTS"
-        Threading.Thread.Sleep(100)
+        Await Threading.Tasks.Task.Delay(100)
 
     End Sub
 

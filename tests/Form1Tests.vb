@@ -2,16 +2,27 @@
 
 Public Class Form1Tests
 
-    Private Shared Function ClickedForm() As Form1
-        Dim form As New Form1()
+    Private Shared Sub Pump(seconds As Integer, Optional until As Func(Of Boolean) = Nothing)
+        Dim stopAt = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < stopAt AndAlso (until Is Nothing OrElse Not until())
+            Application.DoEvents()
+        End While
+    End Sub
+
+    Private Shared Function Clicked(form As Form1) As Form1
         form.Show()
         form.Button1.PerformClick()
+        Pump(5, Function() form.Text = "DELETE REBOTS")
         Return form
     End Function
 
     <Fact>
     Public Sub ContShowsTheStaticPictureAndStartsTheShake()
-        Using form = ClickedForm()
+        Using form As New Form1()
+            Dim labelDrawn As Boolean
+            AddHandler form.Label1.Paint, Sub() labelDrawn = True
+            Clicked(form)
+            Assert.True(labelDrawn)
             Assert.False(form.Button1.Visible)
             Assert.True(form.PictureBox1.Visible)
             Assert.NotNull(form.PictureBox1.Image)
@@ -22,12 +33,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TimerTicksMoveTheWindowAlongTheTopEdge()
-        Using form = ClickedForm()
+        Using form = Clicked(New Form1())
             Dim before = form.Location
-            Dim stopAt = DateTime.Now.AddSeconds(1)
-            While DateTime.Now < stopAt
-                Application.DoEvents()
-            End While
+            Pump(1)
             Assert.NotEqual(before, form.Location)
             Assert.Equal(0, form.Location.Y)
             Assert.InRange(form.Location.X, 0, 28)
