@@ -25,11 +25,9 @@ Public Class Form1
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim cor As New Random
-        For i = 0 To 0 Step 1
-            ' Point(Integer) packs x in the low 16 bits and y in the high bits, so Next(29) gives
-            ' x 0 to 28, y always 0.
-            Me.Location = New Point(cor.Next(29))
-        Next i
+        ' Point(Integer) packs x in the low 16 bits and y in the high bits, so Next(29) gives
+        ' x 0 to 28, y always 0.
+        Me.Location = New Point(cor.Next(29))
     End Sub
 
 End Class
